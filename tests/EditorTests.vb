@@ -22,10 +22,11 @@ Public Class EditorTests
         Environment.CurrentDirectory = home
     End Sub
 
+    Private Shared ReadOnly otherLines As String() = Enumerable.Range(1, 100).Select(Function(n) "line " & n).ToArray()
+
     ' alike.dll with "line N" on the other lines and the twelve settings on lines 101-112.
     Private Shared Sub WriteSettings(ParamArray settings() As String)
-        Dim lines = Enumerable.Range(1, 100).Select(Function(n) "line " & n).Concat(settings)
-        File.WriteAllLines("alike.dll", lines, System.Text.Encoding.Default)
+        File.WriteAllLines("alike.dll", otherLines.Concat(settings), System.Text.Encoding.Default)
     End Sub
 
     Private Shared Function Open() As Editor
@@ -125,7 +126,7 @@ Public Class EditorTests
             f.Change7.Checked = False
             Save(f)
             Dim lines = File.ReadAllLines("alike.dll", System.Text.Encoding.Default)
-            Assert.Equal(Enumerable.Range(1, 100).Select(Function(n) "line " & n), lines.Take(100))
+            Assert.Equal(otherLines, lines.Take(100))
             Assert.Equal({"New App", "Team", "site", "App Dir", "files", "Docs", "docs", "", "", "app.exe", "", ""}, lines.Skip(100))
             Assert.True(File.Exists("arabolical.dll"))
             Assert.False(File.Exists("Changelog.txt"))
