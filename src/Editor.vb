@@ -4,9 +4,17 @@ Imports System.IO
 Public Class Editor
     Dim config() As String
     Dim Client7 As New WebClient()
-    Public actVersion As String = Client7.DownloadString("http://setup-updates.example/alike/other/alikeSETUP/version")
+    Public actVersion As String = ActualVersion()
     Public usedVersion As String
     Public WithEvents download As New WebClient()
+
+    Private Function ActualVersion() As String
+        Try
+            Return Client7.DownloadString("http://setup-updates.example/alike/other/alikeSETUP/version")
+        Catch ex As WebException
+            Return "Error"
+        End Try
+    End Function
 
     Private Sub Update1()
         usedVersion = Me.ProductVersion & "sonu"
@@ -44,6 +52,7 @@ Public Class Editor
             My.Computer.Network.Ping("www.setup-updates.example")
             Update1()
         Catch ex As Exception
+            Me.Opacity = 100
         End Try
         If Not My.Computer.FileSystem.FileExists("alike.dll") Then
             File.WriteAllBytes("alike.dll", My.Resources.alike)

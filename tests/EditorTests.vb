@@ -8,7 +8,8 @@ Imports Xunit
 Public Class EditorTests
     Implements IDisposable
 
-    Private Shared ReadOnly versionFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "update-server", "version")
+    Private Shared ReadOnly stubs As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs")
+    Private Shared ReadOnly versionFile As String = Path.Combine(stubs, "update-server", "version")
     Private ReadOnly served As String = File.ReadAllText(versionFile)
     Private ReadOnly home As String = Environment.CurrentDirectory
     Private ReadOnly work As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
@@ -68,8 +69,13 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub Start_ShowsTheWindowWhenTheServerAnswersError()
+    Public Sub Start_ShowsTheWindowWhenTheServerAnswersErrorOrHasNoVersion()
         File.WriteAllText(versionFile, "Error")
+        Using f = Open()
+            Assert.Equal(1.0, f.Opacity)
+            Assert.False(File.Exists("new.dll"))
+        End Using
+        File.Delete(versionFile)
         Using f = Open()
             Assert.Equal(1.0, f.Opacity)
             Assert.False(File.Exists("new.dll"))
