@@ -39,8 +39,12 @@ Public Class Editor
     End Sub
 
     Private Sub download_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles download.DownloadFileCompleted
-        Process.Start("alikeUpdater.exe")
-        Process.GetCurrentProcess.Kill()
+        If e.Error Is Nothing Then
+            Process.Start("alikeUpdater.exe")
+            Process.GetCurrentProcess.Kill()
+        Else
+            Me.Opacity = 100
+        End If
     End Sub
 
     Private Sub Editor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -170,4 +170,23 @@ Public Class EditorTests
             Assert.Contains("alikeUpdater: " & String.Join(" ", handed).Replace(" http", " from http"), report)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Update_ShowsTheWindowWhenTheUpdaterDownloadFails()
+        Dim updater = Path.Combine(stubs, "alikeUpdater", "bin", "Debug", "net48", "alikeUpdater.exe")
+        File.WriteAllText(versionFile, "1.9.6")
+        File.Move(updater, updater & ".kept")
+        Try
+            Using f = Open()
+                Dim waited = Stopwatch.StartNew()
+                While f.Opacity < 1 And waited.Elapsed.TotalSeconds < 10
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                Assert.Equal(1.0, f.Opacity)
+            End Using
+        Finally
+            File.Move(updater & ".kept", updater)
+        End Try
+    End Sub
 End Class
