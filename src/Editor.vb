@@ -20,7 +20,7 @@ Public Class Editor
         usedVersion = Me.ProductVersion & "sonu"
         usedVersion = usedVersion.Replace(".0sonu", "")
         Version1.Text = "v" & usedVersion
-        If usedVersion < actVersion And Not actVersion = "Error" Then
+        If Not actVersion = "Error" AndAlso New Version(usedVersion) < New Version(actVersion) Then
             download = New WebClient()
             download.DownloadFileAsync(New Uri("http://setup-updates.example/alike/other/alikeUpdater"), "alikeUpdater.exe")
             Dim vFile As String = Application.ExecutablePath
